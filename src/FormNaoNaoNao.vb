@@ -1,0 +1,5 @@
+Public Class FormNaoNaoNao
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
+        Close()
+    End Sub
+End Class
