@@ -2,8 +2,7 @@ Public Class BoardTests
     <Fact>
     Public Sub StartDrawsTheDefaultTextAtTheSavedPlace()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         Assert.StartsWith("    请在此处输入你的桌面", b.lblTitle.Text)
         Assert.Equal(New Point(200, 100), b.Location)
         Dim bmp As Bitmap = b.BackgroundImage, drawn As Integer = 0
@@ -18,8 +17,7 @@ Public Class BoardTests
     <Fact>
     Public Sub SkinMenusSetTheSkinAndRedrawTheBoard()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         Dim items() As ToolStripMenuItem = {b.ToolStripMenuItem18, b.皮肤1ToolStripMenuItem, b.皮肤2ToolStripMenuItem}
         For i As Integer = 0 To 2
             Dim before As Image = b.BackgroundImage
@@ -32,8 +30,7 @@ Public Class BoardTests
     <Fact>
     Public Sub OpacityMenusSetTheOpacity()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         For Each item As ToolStripMenuItem In b.ToolStripMenuItem6.DropDownItems
             item.PerformClick()
             Assert.Equal(Val(item.Text) / 100, b.Opacity, 2)
@@ -43,8 +40,7 @@ Public Class BoardTests
     <Fact>
     Public Sub SearchBoxIsHiddenOrShownAndOpensTheSearchAddress()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.ToolStripMenuItemSearch.PerformClick()
         Assert.False(b.TextBoxSearChText.Visible Or b.ButtonSearch.Visible)
         Assert.Equal("显示桌面搜索", b.ToolStripMenuItemSearch.Text)
@@ -59,8 +55,7 @@ Public Class BoardTests
     <Fact>
     Public Sub TextBackgroundIsShownOrHidden()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.ToolStripMenuItem7.PerformClick()
         Assert.Equal("隐藏文字背景", b.ToolStripMenuItem7.Text)
         Dim r As Rectangle = b.panTextArea.Bounds
@@ -75,8 +70,7 @@ Public Class BoardTests
     <Fact>
     Public Sub MinimiseHidesTheBoardAndTrayDoubleClickBringsItBack()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.最小化ToolStripMenuItem.PerformClick()
         Assert.False(b.Visible)
         GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b.NotifyIcon1, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
@@ -86,8 +80,7 @@ Public Class BoardTests
     <Fact>
     Public Sub DraggingMovesTheBoard()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         Pump(Function() False, 500)
         Dim x As Integer = b.Left + 100, y As Integer = b.Top + 80
         Dim mouse As Diagnostics.Process = Diagnostics.Process.Start("xdotool", String.Format("mousemove {0} {1} mousedown 1 sleep 0.5 mousemove {2} {3} sleep 0.5 mouseup 1", x, y, x + 40, y + 30))
@@ -104,8 +97,7 @@ Public Class BoardTests
             Return
         End If
         Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").DeleteValue("DesktopDecretary", False)
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.皮肤2ToolStripMenuItem.PerformClick()
         b.ToolStripMenuItem7.PerformClick()
         b.Location = New Point(300, 200)
@@ -122,8 +114,7 @@ Public Class BoardTests
     <Fact>
     Public Sub SavedSettingsAreReadBackAtTheNextStart()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.皮肤2ToolStripMenuItem.PerformClick()
         b.ToolStripMenuItem7.PerformClick()
         b.ToolStripMenuItemSearch.PerformClick()

@@ -16,6 +16,12 @@ Friend Module Child
         End Get
     End Property
 
+    'The board, opened as the program opens it at the start.
+    Public Function Board() As FormBoard
+        Forms.FormBoard.Show()
+        Return Forms.FormBoard
+    End Function
+
     <STAThread>
     Public Sub Main(ByVal args() As String)
         Active = True

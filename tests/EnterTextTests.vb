@@ -2,8 +2,7 @@ Public Class EnterTextTests
     <Fact>
     Public Sub EditedTextAndLookChangeTheBoardAndAreReadAtTheNextStart()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.ToolStripMenuItemEdit.PerformClick()
         Dim f As FormEnterText = Shown(Of FormEnterText)()
         Assert.Equal(b.lblTitle.Text, f.TextBoxText.Text)
@@ -19,8 +18,7 @@ Public Class EnterTextTests
         Assert.NotSame(before, b.BackgroundImage)
         b.Dispose()
         ColorMode = False : Color0 = Nothing : LunKuoXian = False : Color4 = Nothing : mFont = Nothing
-        b = Forms.FormBoard
-        b.Show()
+        b = Board()
         Assert.Equal("明天九点" & vbCrLf & "开会", b.lblTitle.Text)
         Assert.True(ColorMode And LunKuoXian)
         Assert.Equal(Color.Blue.ToArgb(), Color0.ToArgb())
@@ -33,8 +31,7 @@ Public Class EnterTextTests
     <Fact>
     Public Sub CancelChangesNothing()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         Dim text As String = b.lblTitle.Text
         b.ToolStripMenuItemEdit.PerformClick()
         Dim f As FormEnterText = Shown(Of FormEnterText)()

@@ -2,8 +2,7 @@ Public Class LockTests
     <Fact>
     Public Sub PasswordSetInUnlockPassIsTheOneThatUnlocks()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.ToolStripMenuItem20.PerformClick()
         Shown(Of FormLockScreen)().ButtonUnlock.PerformClick()
         Assert.Null(Shown(Of FormLockScreen)())
@@ -28,8 +27,7 @@ Public Class LockTests
     <Fact>
     Public Sub WrongCurrentPasswordOrDifferentNewOnesLeaveThePasswordAsItWas()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         UnlockKey = "旧的"
         b.桌面解锁密码ToolStripMenuItem.PerformClick()
         Dim p As FormUnlockPass = Shown(Of FormUnlockPass)()

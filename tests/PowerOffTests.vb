@@ -1,7 +1,6 @@
 Public Class PowerOffTests
     'Sets the timed shutdown in FormPowerOff to this second and lets the board's timer reach it.
     Private Function ShutdownShown(ByVal b As FormBoard) As FormGuanJiTiShi
-        b.Show()
         b.ToolStripMenuItem22.PerformClick()
         Dim f As FormPowerOff = Shown(Of FormPowerOff)()
         f.CheckBoxOn.Checked = True
@@ -18,8 +17,7 @@ Public Class PowerOffTests
             Assert.Contains("ExitWindowsEx(5, 0)", Output)
             Return
         End If
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.皮肤2ToolStripMenuItem.PerformClick()
         Dim g As FormGuanJiTiShi = ShutdownShown(b)
         Assert.Equal("3", IO.File.ReadAllLines(Application.StartupPath & "/OOptions.Dat")(0))
@@ -35,7 +33,7 @@ Public Class PowerOffTests
             Assert.DoesNotContain("ExitWindowsEx", Output)
             Return
         End If
-        Dim g As FormGuanJiTiShi = ShutdownShown(Forms.FormBoard)
+        Dim g As FormGuanJiTiShi = ShutdownShown(Board())
         g.TimerCountDown.Interval = 10
         g.ButtonCancel.PerformClick()
         Assert.False(PowerOffStatus)

@@ -4,16 +4,19 @@ Public Class ReminderTests
         Return Today.AddSeconds(Math.Floor(Now.TimeOfDay.TotalSeconds))
     End Function
 
+    Private Sub Add(ByVal f As FormRiCheng, ByVal time As Date, ByVal things As String)
+        f.DateTimePickerTime.Value = time
+        f.TextBoxThings.Text = things
+        f.ButtonAdd.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub ReminderAddedInRiChengIsShownWhenItsTimeComes()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.日程提醒ToolStripMenuItem.PerformClick()
         Dim f As FormRiCheng = Shown(Of FormRiCheng)()
-        f.DateTimePickerTime.Value = ThisSecond()
-        f.TextBoxThings.Text = "交周报"
-        f.ButtonAdd.PerformClick()
+        Add(f, ThisSecond(), "交周报")
         Assert.Equal(1, f.ListBoxRiCheng.Items.Count)
         b.TimerCM.Interval = 100
         Pump(Function() Shown(Of FormTiXingZhong)() IsNot Nothing)
@@ -23,20 +26,16 @@ Public Class ReminderTests
     <Fact>
     Public Sub DeletedReminderNoLongerFires()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.日程提醒ToolStripMenuItem.PerformClick()
         Dim f As FormRiCheng = Shown(Of FormRiCheng)()
-        f.DateTimePickerTime.Value = ThisSecond()
-        f.TextBoxThings.Text = "取消的会"
-        f.ButtonAdd.PerformClick()
-        f.DateTimePickerTime.Value = ThisSecond().AddDays(1)
-        f.TextBoxThings.Text = "明天的会"
-        f.ButtonAdd.PerformClick()
+        Dim tomorrow As Date = ThisSecond().AddDays(1)
+        Add(f, ThisSecond(), "取消的会")
+        Add(f, tomorrow, "明天的会")
         f.ListBoxRiCheng.SelectedIndex = 0
         f.ButtonDelete.PerformClick()
         Assert.Equal({"明天的会"}, TiXingThings)
-        Assert.Equal({ThisSecond().AddDays(1)}, TiXingTime)
+        Assert.Equal({tomorrow}, TiXingTime)
         f.ListBoxRiCheng.SelectedIndex = 0
         f.ButtonDelete.PerformClick()
         Assert.Equal(-1, UBound(TiXingTime))
@@ -49,8 +48,7 @@ Public Class ReminderTests
     <Fact>
     Public Sub AlarmSetInNaoLingRingsAtItsTime()
         If Not InChild(Me) Then Return
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.闹铃ToolStripMenuItem.PerformClick()
         Dim f As FormNaoLing = Shown(Of FormNaoLing)()
         Dim ring As Date = ThisSecond()

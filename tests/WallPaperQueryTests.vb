@@ -5,8 +5,7 @@ Public Class WallPaperQueryTests
         Dim pictures() As String = {Folder & "wp1.png", Folder & "wp2.png"}
         Call New Bitmap(30, 20).Save(pictures(0), Imaging.ImageFormat.Png)
         Call New Bitmap(40, 10).Save(pictures(1), Imaging.ImageFormat.Png)
-        Dim b As FormBoard = Forms.FormBoard
-        b.Show()
+        Dim b As FormBoard = Board()
         b.ToolStripMenuItem5.PerformClick()
         Dim f As FormWallPaper = Shown(Of FormWallPaper)()
         f.ListBoxPictures.Items.AddRange(pictures)
@@ -32,8 +31,7 @@ Public Class WallPaperQueryTests
     <Fact>
     Public Sub SiteChosenInQueryOpensInTheBrowser()
         If Not InChild(Me) Then Return
-        Forms.FormBoard.Show()
-        Forms.FormBoard.实用查询ToolStripMenuItem.PerformClick()
+        Board().实用查询ToolStripMenuItem.PerformClick()
         Dim f As FormQuery = Shown(Of FormQuery)()
         f.ListBoxSites.SelectedIndex = 2
         Assert.Equal("http://www.qq.com", BrowserAddress(AddressOf f.ButtonGo.PerformClick))
