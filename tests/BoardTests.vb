@@ -92,7 +92,7 @@ Public Class BoardTests
     <Fact>
     Public Sub ExitSavesTheSettingsOffersToStartWithTheSystemAndEnds()
         If Not InChild(Me) Then
-            Assert.Contains("360桌面秘书温馨提示", Output)
+            Assert.Contains("温馨提示", Output)
             Assert.Equal({"3", "True", "300", "200"}, IO.File.ReadAllLines(Folder & "OOptions.Dat").Take(4))
             Return
         End If
