@@ -78,7 +78,6 @@ Partial Class FormEnterText
         '
         'ButtonCancel
         '
-        Me.ButtonCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.ButtonCancel.Location = New System.Drawing.Point(397, 262)
         Me.ButtonCancel.Text = "取消"
         '

@@ -65,6 +65,11 @@ Friend Module Child
         Loop
     End Sub
 
+    'This moment as the time pickers give it: whole seconds.
+    Public Function ThisSecond() As Date
+        Return Today.AddSeconds(Math.Floor(Now.TimeOfDay.TotalSeconds))
+    End Function
+
     'The form of that type that the program has open, or Nothing.
     Public Function Shown(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()

@@ -4,7 +4,7 @@ Public Class PowerOffTests
         b.ToolStripMenuItem22.PerformClick()
         Dim f As FormPowerOff = Shown(Of FormPowerOff)()
         f.CheckBoxOn.Checked = True
-        f.DateTimePickerTime.Value = Today.AddSeconds(Math.Floor(Now.TimeOfDay.TotalSeconds))
+        f.DateTimePickerTime.Value = ThisSecond()
         f.ButtonOK.PerformClick()
         b.TimerCM.Interval = 100
         Pump(Function() Shown(Of FormGuanJiTiShi)() IsNot Nothing)

@@ -1,9 +1,4 @@
 Public Class ReminderTests
-    'A time of day as the pickers give it: whole seconds.
-    Private Function ThisSecond() As Date
-        Return Today.AddSeconds(Math.Floor(Now.TimeOfDay.TotalSeconds))
-    End Function
-
     Private Sub Add(ByVal f As FormRiCheng, ByVal time As Date, ByVal things As String)
         f.DateTimePickerTime.Value = time
         f.TextBoxThings.Text = things
