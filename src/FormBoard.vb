@@ -68,14 +68,17 @@ Public Class FormBoard
                 Dim gBmp As New Bitmap(My.Resources.None)
                 gBmp.MakeTransparent(FormBmp.GetPixel(0, 0))
                 g.DrawImage(gBmp, gBmp.GetBounds(GraphicsUnit.Pixel))
+                gBmp.Dispose()
             Case 0, 2
                 Dim gBmp As New Bitmap(My.Resources.Pencil)
                 gBmp.MakeTransparent(FormBmp.GetPixel(0, 0))
                 g.DrawImage(gBmp, gBmp.GetBounds(GraphicsUnit.Pixel))
+                gBmp.Dispose()
             Case 3
                 Dim gBmp As New Bitmap(My.Resources.Mouse)
                 gBmp.MakeTransparent(FormBmp.GetPixel(0, 0))
                 g.DrawImage(gBmp, gBmp.GetBounds(GraphicsUnit.Pixel))
+                gBmp.Dispose()
         End Select
         Using FromBmp As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath
             Using strFormat As StringFormat = New StringFormat()
@@ -115,9 +118,11 @@ Public Class FormBoard
                 End Using
             End If
         End Using
+        g.Dispose()
 
         BackColor = Color.Black
         TransparencyKey = BackColor
+        If Not Me.BackgroundImage Is Nothing Then Me.BackgroundImage.Dispose()
         Me.BackgroundImage = FormBmp
     End Sub
 
@@ -127,8 +132,8 @@ Public Class FormBoard
         FilePath = Application.StartupPath
         FilePath = FilePath & "\Options.Dat"
         Dim SR2 As IO.StreamReader
-        SR2 = New IO.StreamReader(FilePath, System.Text.Encoding.Default)
         Try
+            SR2 = New IO.StreamReader(FilePath, System.Text.Encoding.Default)
             tmp = SR2.ReadLine()
             ColorMode = tmp  '字体描边颜色单色
             tmp = SR2.ReadLine()
@@ -168,7 +173,7 @@ Public Class FormBoard
 
 
         Catch
-            SR2.Close()
+            If Not SR2 Is Nothing Then SR2.Close()
             SR2 = Nothing
         End Try
         If Not SR2 Is Nothing Then
@@ -183,8 +188,8 @@ Public Class FormBoard
         FilePath = Application.StartupPath
         FilePath = FilePath & "\OOptions.Dat"
         Dim SR2 As IO.StreamReader
-        SR2 = New IO.StreamReader(FilePath, System.Text.Encoding.Default)
         Try
+            SR2 = New IO.StreamReader(FilePath, System.Text.Encoding.Default)
             tmp = SR2.ReadLine()
             SkinID = tmp
             tmp = SR2.ReadLine()
@@ -226,7 +231,7 @@ Public Class FormBoard
             tmp = SR2.ReadLine()
             SearchOn = tmp
         Catch
-            SR2.Close()
+            If Not SR2 Is Nothing Then SR2.Close()
             SR2 = Nothing
         End Try
         If Not SR2 Is Nothing Then
@@ -241,10 +246,10 @@ Public Class FormBoard
         FilePath = Application.StartupPath
         FilePath = FilePath & "\Alert.Dat"
         Dim SR As IO.StreamReader
-        SR = New IO.StreamReader(FilePath, System.Text.Encoding.Default)
         Dim TempNum As Integer
         Dim i As Integer
         Try
+            SR = New IO.StreamReader(FilePath, System.Text.Encoding.Default)
             strtmp = SR.ReadLine()
             TempNum = strtmp
             ReDim TiXingTime(TempNum)
@@ -258,7 +263,7 @@ Public Class FormBoard
                 TiXingThings(i) = strtmp
             Next
         Catch
-            SR.Close()
+            If Not SR Is Nothing Then SR.Close()
             SR = Nothing
         End Try
         If Not SR Is Nothing Then
@@ -379,9 +384,11 @@ Public Class FormBoard
             If (WallPaperChangeOn) Then
                 If (DateAdd(DateInterval.Minute, WPCTime, PreWPCTime) < Now) Then
                     Dim bmp As Bitmap
+                    Dim WPFile As String = Application.LocalUserAppDataPath & "\wp.bmp"
                     ComboBoxWallPaper.SelectedIndex = WPIndex
                     bmp = Bitmap.FromFile(ComboBoxWallPaper.Text)
-                    bmp.Save("c:\windows\wp.bmp", Imaging.ImageFormat.Bmp)
+                    bmp.Save(WPFile, Imaging.ImageFormat.Bmp)
+                    bmp.Dispose()
                     If WPDisplayM = 1 Then
                         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "TileWallpaper", "0")
                         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WallpaperStyle", "0")
@@ -389,7 +396,7 @@ Public Class FormBoard
                         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "TileWallpaper", "0")
                         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WallpaperStyle", "2")
                     End If
-                    SetWallpaper("c:\windows\wp.bmp")
+                    SetWallpaper(WPFile)
                     PreWPCTime = Now()
                     WPIndex = WPIndex + 1
                     If WPIndex = ComboBoxWallPaper.Items.Count Then

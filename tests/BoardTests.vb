@@ -15,6 +15,18 @@ Public Class BoardTests
     End Sub
 
     <Fact>
+    Public Sub FirstStartWithoutDataFilesDrawsTheDefaultText()
+        If Not InChild(Me) Then Return
+        For Each name As String In {"Options.Dat", "OOptions.Dat", "Alert.Dat"}
+            IO.File.Delete(Folder & name)
+        Next
+        Dim b As FormBoard = Board()
+        Assert.StartsWith("    请在此处输入你的桌面", b.lblTitle.Text)
+        Assert.True(b.lblTitle.Font.Bold)
+        Assert.NotNull(b.BackgroundImage)
+    End Sub
+
+    <Fact>
     Public Sub SkinMenusSetTheSkinAndRedrawTheBoard()
         If Not InChild(Me) Then Return
         Dim b As FormBoard = Board()

@@ -21,6 +21,7 @@ Public Class WallPaperQueryTests
             PreWPCTime = Now.AddMinutes(-6)
             Pump(Function() My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "Wallpaper", "") <> "")
             Dim wallpaper As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "Wallpaper", "")
+            Assert.StartsWith(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), wallpaper)
             Assert.Equal("2", My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WallpaperStyle", ""))
             Using shown As New Bitmap(wallpaper)
                 Assert.Equal(size, shown.Size)
