@@ -1,6 +1,6 @@
 Public Class FormBoard
     Delegate Sub ShowProgressDelegate(ByVal progress As Integer) '这个声明一种类型，不是一个变量
-    Private Sub frmBoard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub FormBoard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         FormEnterText.Show()
     End Sub
 
@@ -275,7 +275,7 @@ Public Class FormBoard
     Private Sub FormBoard_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
     End Sub
 
-    Public Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub FormBoard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InitOption()
         InitOOption()
         InitTiXing()
@@ -352,7 +352,7 @@ Public Class FormBoard
     End Sub
 
 
-    Private Sub frmSplash_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub FormBoard_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ReleaseCapture()
         SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
@@ -428,7 +428,7 @@ Public Class FormBoard
     Private Sub FormBoard_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
     End Sub
 
-    Private Sub frmSplash_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FormBoard_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         SetProcessWorkingSetSize()
     End Sub
 
