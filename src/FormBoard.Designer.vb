@@ -27,37 +27,37 @@ Partial Class FormBoard
         Me.ToolStripMenuItemEdit = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.实用查询ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem21 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem20 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem23 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem24 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.皮肤1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.皮肤2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem14 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem15 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem16 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem17 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItemLock = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItemSettings = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemSkin = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemSkinNone = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemSkinPencil = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemSkinMouse = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity100 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity90 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity80 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity70 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity60 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity50 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity40 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity30 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity20 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemOpacity10 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItemSearch = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItemBackground = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItemWallPaper = New System.Windows.Forms.ToolStripMenuItem()
         Me.日程提醒ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.闹铃ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem19 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
         Me.桌面解锁密码ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem22 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItemPowerOff = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.最小化ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.退出ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.panTextArea = New System.Windows.Forms.Panel()
         Me.ComboBoxWallPaper = New System.Windows.Forms.ComboBox()
@@ -89,8 +89,8 @@ Partial Class FormBoard
         '
         'ContextMenuStripMain
         '
-        Me.ContextMenuStripMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemEdit, Me.ToolStripSeparator1, Me.实用查询ToolStripMenuItem, Me.ToolStripMenuItem21, Me.ToolStripMenuItem20, Me.ToolStripMenuItem23, Me.ToolStripMenuItem24, Me.ToolStripMenuItem1, Me.最小化ToolStripMenuItem, Me.ToolStripMenuItem2, Me.退出ToolStripMenuItem})
-        Me.ContextMenuStripMain.Name = "ContextMenuStrip1"
+        Me.ContextMenuStripMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemEdit, Me.ToolStripSeparator1, Me.实用查询ToolStripMenuItem, Me.ToolStripSeparator2, Me.ToolStripMenuItemLock, Me.ToolStripSeparator3, Me.ToolStripMenuItemSettings, Me.ToolStripSeparator4, Me.最小化ToolStripMenuItem, Me.ToolStripSeparator5, Me.退出ToolStripMenuItem})
+        Me.ContextMenuStripMain.Name = "ContextMenuStripMain"
         Me.ContextMenuStripMain.Size = New System.Drawing.Size(153, 188)
         '
         'ToolStripMenuItemEdit
@@ -110,120 +110,120 @@ Partial Class FormBoard
         Me.实用查询ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.实用查询ToolStripMenuItem.Text = "上网导航"
         '
-        'ToolStripMenuItem21
+        'ToolStripSeparator2
         '
-        Me.ToolStripMenuItem21.Name = "ToolStripMenuItem21"
-        Me.ToolStripMenuItem21.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(149, 6)
         '
-        'ToolStripMenuItem20
+        'ToolStripMenuItemLock
         '
-        Me.ToolStripMenuItem20.Name = "ToolStripMenuItem20"
-        Me.ToolStripMenuItem20.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem20.Text = "锁定计算机"
+        Me.ToolStripMenuItemLock.Name = "ToolStripMenuItemLock"
+        Me.ToolStripMenuItemLock.Size = New System.Drawing.Size(152, 22)
+        Me.ToolStripMenuItemLock.Text = "锁定计算机"
         '
-        'ToolStripMenuItem23
+        'ToolStripSeparator3
         '
-        Me.ToolStripMenuItem23.Name = "ToolStripMenuItem23"
-        Me.ToolStripMenuItem23.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(149, 6)
         '
-        'ToolStripMenuItem24
+        'ToolStripMenuItemSettings
         '
-        Me.ToolStripMenuItem24.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripMenuItem6, Me.ToolStripMenuItemSearch, Me.ToolStripMenuItem7, Me.ToolStripMenuItem3, Me.ToolStripMenuItem5, Me.日程提醒ToolStripMenuItem, Me.闹铃ToolStripMenuItem, Me.ToolStripMenuItem19, Me.桌面解锁密码ToolStripMenuItem, Me.ToolStripMenuItem22})
-        Me.ToolStripMenuItem24.Name = "ToolStripMenuItem24"
-        Me.ToolStripMenuItem24.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem24.Text = "设置"
+        Me.ToolStripMenuItemSettings.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemSkin, Me.ToolStripMenuItemOpacity, Me.ToolStripMenuItemSearch, Me.ToolStripMenuItemBackground, Me.ToolStripSeparator6, Me.ToolStripMenuItemWallPaper, Me.日程提醒ToolStripMenuItem, Me.闹铃ToolStripMenuItem, Me.ToolStripSeparator7, Me.桌面解锁密码ToolStripMenuItem, Me.ToolStripMenuItemPowerOff})
+        Me.ToolStripMenuItemSettings.Name = "ToolStripMenuItemSettings"
+        Me.ToolStripMenuItemSettings.Size = New System.Drawing.Size(152, 22)
+        Me.ToolStripMenuItemSettings.Text = "设置"
         '
-        'ToolStripMenuItem4
+        'ToolStripMenuItemSkin
         '
-        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem18, Me.皮肤1ToolStripMenuItem, Me.皮肤2ToolStripMenuItem})
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(154, 22)
-        Me.ToolStripMenuItem4.Text = "皮肤"
+        Me.ToolStripMenuItemSkin.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemSkinNone, Me.ToolStripMenuItemSkinPencil, Me.ToolStripMenuItemSkinMouse})
+        Me.ToolStripMenuItemSkin.Name = "ToolStripMenuItemSkin"
+        Me.ToolStripMenuItemSkin.Size = New System.Drawing.Size(154, 22)
+        Me.ToolStripMenuItemSkin.Text = "皮肤"
         '
-        'ToolStripMenuItem18
+        'ToolStripMenuItemSkinNone
         '
-        Me.ToolStripMenuItem18.Name = "ToolStripMenuItem18"
-        Me.ToolStripMenuItem18.Size = New System.Drawing.Size(106, 22)
-        Me.ToolStripMenuItem18.Text = "无"
+        Me.ToolStripMenuItemSkinNone.Name = "ToolStripMenuItemSkinNone"
+        Me.ToolStripMenuItemSkinNone.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripMenuItemSkinNone.Text = "无"
         '
-        '皮肤1ToolStripMenuItem
+        'ToolStripMenuItemSkinPencil
         '
-        Me.皮肤1ToolStripMenuItem.Name = "皮肤1ToolStripMenuItem"
-        Me.皮肤1ToolStripMenuItem.Size = New System.Drawing.Size(106, 22)
-        Me.皮肤1ToolStripMenuItem.Text = "铅笔"
+        Me.ToolStripMenuItemSkinPencil.Name = "ToolStripMenuItemSkinPencil"
+        Me.ToolStripMenuItemSkinPencil.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripMenuItemSkinPencil.Text = "铅笔"
         '
-        '皮肤2ToolStripMenuItem
+        'ToolStripMenuItemSkinMouse
         '
-        Me.皮肤2ToolStripMenuItem.Name = "皮肤2ToolStripMenuItem"
-        Me.皮肤2ToolStripMenuItem.Size = New System.Drawing.Size(106, 22)
-        Me.皮肤2ToolStripMenuItem.Text = "米老鼠"
+        Me.ToolStripMenuItemSkinMouse.Name = "ToolStripMenuItemSkinMouse"
+        Me.ToolStripMenuItemSkinMouse.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripMenuItemSkinMouse.Text = "米老鼠"
         '
-        'ToolStripMenuItem6
+        'ToolStripMenuItemOpacity
         '
-        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.ToolStripMenuItem17})
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(154, 22)
-        Me.ToolStripMenuItem6.Text = "透明度"
+        Me.ToolStripMenuItemOpacity.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemOpacity100, Me.ToolStripMenuItemOpacity90, Me.ToolStripMenuItemOpacity80, Me.ToolStripMenuItemOpacity70, Me.ToolStripMenuItemOpacity60, Me.ToolStripMenuItemOpacity50, Me.ToolStripMenuItemOpacity40, Me.ToolStripMenuItemOpacity30, Me.ToolStripMenuItemOpacity20, Me.ToolStripMenuItemOpacity10})
+        Me.ToolStripMenuItemOpacity.Name = "ToolStripMenuItemOpacity"
+        Me.ToolStripMenuItemOpacity.Size = New System.Drawing.Size(154, 22)
+        Me.ToolStripMenuItemOpacity.Text = "透明度"
         '
-        'ToolStripMenuItem8
+        'ToolStripMenuItemOpacity100
         '
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem8.Text = "100%"
+        Me.ToolStripMenuItemOpacity100.Name = "ToolStripMenuItemOpacity100"
+        Me.ToolStripMenuItemOpacity100.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity100.Text = "100%"
         '
-        'ToolStripMenuItem9
+        'ToolStripMenuItemOpacity90
         '
-        Me.ToolStripMenuItem9.Name = "ToolStripMenuItem9"
-        Me.ToolStripMenuItem9.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem9.Text = "90%"
+        Me.ToolStripMenuItemOpacity90.Name = "ToolStripMenuItemOpacity90"
+        Me.ToolStripMenuItemOpacity90.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity90.Text = "90%"
         '
-        'ToolStripMenuItem10
+        'ToolStripMenuItemOpacity80
         '
-        Me.ToolStripMenuItem10.Name = "ToolStripMenuItem10"
-        Me.ToolStripMenuItem10.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem10.Text = "80%"
+        Me.ToolStripMenuItemOpacity80.Name = "ToolStripMenuItemOpacity80"
+        Me.ToolStripMenuItemOpacity80.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity80.Text = "80%"
         '
-        'ToolStripMenuItem11
+        'ToolStripMenuItemOpacity70
         '
-        Me.ToolStripMenuItem11.Name = "ToolStripMenuItem11"
-        Me.ToolStripMenuItem11.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem11.Text = "70%"
+        Me.ToolStripMenuItemOpacity70.Name = "ToolStripMenuItemOpacity70"
+        Me.ToolStripMenuItemOpacity70.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity70.Text = "70%"
         '
-        'ToolStripMenuItem12
+        'ToolStripMenuItemOpacity60
         '
-        Me.ToolStripMenuItem12.Name = "ToolStripMenuItem12"
-        Me.ToolStripMenuItem12.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem12.Text = "60%"
+        Me.ToolStripMenuItemOpacity60.Name = "ToolStripMenuItemOpacity60"
+        Me.ToolStripMenuItemOpacity60.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity60.Text = "60%"
         '
-        'ToolStripMenuItem13
+        'ToolStripMenuItemOpacity50
         '
-        Me.ToolStripMenuItem13.Name = "ToolStripMenuItem13"
-        Me.ToolStripMenuItem13.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem13.Text = "50%"
+        Me.ToolStripMenuItemOpacity50.Name = "ToolStripMenuItemOpacity50"
+        Me.ToolStripMenuItemOpacity50.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity50.Text = "50%"
         '
-        'ToolStripMenuItem14
+        'ToolStripMenuItemOpacity40
         '
-        Me.ToolStripMenuItem14.Name = "ToolStripMenuItem14"
-        Me.ToolStripMenuItem14.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem14.Text = "40%"
+        Me.ToolStripMenuItemOpacity40.Name = "ToolStripMenuItemOpacity40"
+        Me.ToolStripMenuItemOpacity40.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity40.Text = "40%"
         '
-        'ToolStripMenuItem15
+        'ToolStripMenuItemOpacity30
         '
-        Me.ToolStripMenuItem15.Name = "ToolStripMenuItem15"
-        Me.ToolStripMenuItem15.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem15.Text = "30%"
+        Me.ToolStripMenuItemOpacity30.Name = "ToolStripMenuItemOpacity30"
+        Me.ToolStripMenuItemOpacity30.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity30.Text = "30%"
         '
-        'ToolStripMenuItem16
+        'ToolStripMenuItemOpacity20
         '
-        Me.ToolStripMenuItem16.Name = "ToolStripMenuItem16"
-        Me.ToolStripMenuItem16.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem16.Text = "20%"
+        Me.ToolStripMenuItemOpacity20.Name = "ToolStripMenuItemOpacity20"
+        Me.ToolStripMenuItemOpacity20.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity20.Text = "20%"
         '
-        'ToolStripMenuItem17
+        'ToolStripMenuItemOpacity10
         '
-        Me.ToolStripMenuItem17.Name = "ToolStripMenuItem17"
-        Me.ToolStripMenuItem17.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem17.Text = "10%"
+        Me.ToolStripMenuItemOpacity10.Name = "ToolStripMenuItemOpacity10"
+        Me.ToolStripMenuItemOpacity10.Size = New System.Drawing.Size(94, 22)
+        Me.ToolStripMenuItemOpacity10.Text = "10%"
         '
         'ToolStripMenuItemSearch
         '
@@ -231,22 +231,22 @@ Partial Class FormBoard
         Me.ToolStripMenuItemSearch.Size = New System.Drawing.Size(154, 22)
         Me.ToolStripMenuItemSearch.Text = "隐藏桌面搜索"
         '
-        'ToolStripMenuItem7
+        'ToolStripMenuItemBackground
         '
-        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
-        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(154, 22)
-        Me.ToolStripMenuItem7.Text = "显示文字背景"
+        Me.ToolStripMenuItemBackground.Name = "ToolStripMenuItemBackground"
+        Me.ToolStripMenuItemBackground.Size = New System.Drawing.Size(154, 22)
+        Me.ToolStripMenuItemBackground.Text = "显示文字背景"
         '
-        'ToolStripMenuItem3
+        'ToolStripSeparator6
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(151, 6)
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(151, 6)
         '
-        'ToolStripMenuItem5
+        'ToolStripMenuItemWallPaper
         '
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(154, 22)
-        Me.ToolStripMenuItem5.Text = "桌面壁纸自动换"
+        Me.ToolStripMenuItemWallPaper.Name = "ToolStripMenuItemWallPaper"
+        Me.ToolStripMenuItemWallPaper.Size = New System.Drawing.Size(154, 22)
+        Me.ToolStripMenuItemWallPaper.Text = "桌面壁纸自动换"
         '
         '日程提醒ToolStripMenuItem
         '
@@ -260,10 +260,10 @@ Partial Class FormBoard
         Me.闹铃ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.闹铃ToolStripMenuItem.Text = "闹铃"
         '
-        'ToolStripMenuItem19
+        'ToolStripSeparator7
         '
-        Me.ToolStripMenuItem19.Name = "ToolStripMenuItem19"
-        Me.ToolStripMenuItem19.Size = New System.Drawing.Size(151, 6)
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(151, 6)
         '
         '桌面解锁密码ToolStripMenuItem
         '
@@ -271,16 +271,16 @@ Partial Class FormBoard
         Me.桌面解锁密码ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.桌面解锁密码ToolStripMenuItem.Text = "桌面解锁密码"
         '
-        'ToolStripMenuItem22
+        'ToolStripMenuItemPowerOff
         '
-        Me.ToolStripMenuItem22.Name = "ToolStripMenuItem22"
-        Me.ToolStripMenuItem22.Size = New System.Drawing.Size(154, 22)
-        Me.ToolStripMenuItem22.Text = "定时关机"
+        Me.ToolStripMenuItemPowerOff.Name = "ToolStripMenuItemPowerOff"
+        Me.ToolStripMenuItemPowerOff.Size = New System.Drawing.Size(154, 22)
+        Me.ToolStripMenuItemPowerOff.Text = "定时关机"
         '
-        'ToolStripMenuItem1
+        'ToolStripSeparator4
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(149, 6)
         '
         '最小化ToolStripMenuItem
         '
@@ -288,10 +288,10 @@ Partial Class FormBoard
         Me.最小化ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.最小化ToolStripMenuItem.Text = "最小化"
         '
-        'ToolStripMenuItem2
+        'ToolStripSeparator5
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(149, 6)
         '
         '退出ToolStripMenuItem
         '
@@ -374,9 +374,9 @@ Partial Class FormBoard
     Friend WithEvents TimerCM As System.Windows.Forms.Timer
     Friend WithEvents ContextMenuStripMain As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 实用查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 最小化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItemEdit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
@@ -385,32 +385,32 @@ Partial Class FormBoard
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ButtonSearch As System.Windows.Forms.Button
     Friend WithEvents TextBoxSearChText As System.Windows.Forms.TextBox
-    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 皮肤1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 皮肤2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemLock As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItemSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemSkin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemSkinNone As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemSkinPencil As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemSkinMouse As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity90 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity80 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpacity10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemWallPaper As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemBackground As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemPowerOff As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 日程提醒ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 闹铃ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItemSearch As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 桌面解锁密码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -288,9 +288,9 @@ Public Class FormBoard
         End If
         lblTitle.Font = mFont
         If BackG Then
-            ToolStripMenuItem7.Text = "隐藏文字背景"
+            ToolStripMenuItemBackground.Text = "隐藏文字背景"
         Else
-            ToolStripMenuItem7.Text = "显示文字背景"
+            ToolStripMenuItemBackground.Text = "显示文字背景"
         End If
         If SearchOn Then
             ToolStripMenuItemSearch.Text = "隐藏桌面搜索"
@@ -519,7 +519,7 @@ Public Class FormBoard
         End
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemEdit.Click
+    Private Sub ToolStripMenuItemEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemEdit.Click
         FormEnterText.Show()
     End Sub
 
@@ -546,11 +546,11 @@ Public Class FormBoard
         Process.Start(sUrl)
     End Sub
 
-    Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem20.Click
+    Private Sub ToolStripMenuItemLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemLock.Click
         FormLockScreen.Show()
     End Sub
 
-    Private Sub ToolStripMenuItemSearch_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemSearch.Click
+    Private Sub ToolStripMenuItemSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemSearch.Click
         SearchOn = Not SearchOn
         If SearchOn Then
             ToolStripMenuItemSearch.Text = "隐藏桌面搜索"
@@ -560,90 +560,90 @@ Public Class FormBoard
         ReDrawForm()
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub ToolStripMenuItemBackground_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemBackground.Click
         BackG = Not BackG
         If BackG Then
-            ToolStripMenuItem7.Text = "隐藏文字背景"
+            ToolStripMenuItemBackground.Text = "隐藏文字背景"
         Else
-            ToolStripMenuItem7.Text = "显示文字背景"
+            ToolStripMenuItemBackground.Text = "显示文字背景"
         End If
         ReDrawForm()
     End Sub
 
 
-    Private Sub 日程提醒ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 日程提醒ToolStripMenuItem.Click
+    Private Sub 日程提醒ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 日程提醒ToolStripMenuItem.Click
         FormRiCheng.Show()
     End Sub
 
-    Private Sub 闹铃ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 闹铃ToolStripMenuItem.Click
+    Private Sub 闹铃ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 闹铃ToolStripMenuItem.Click
         FormNaoLing.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem22_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem22.Click
+    Private Sub ToolStripMenuItemPowerOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemPowerOff.Click
         FormPowerOff.Show()
     End Sub
 
 
 
-    Private Sub 皮肤1ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 皮肤1ToolStripMenuItem.Click
+    Private Sub ToolStripMenuItemSkinPencil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemSkinPencil.Click
         SkinID = 2
         ReDrawForm()
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItemWallPaper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemWallPaper.Click
         FormWallPaper.Show()
     End Sub
 
 
 
-    Private Sub ToolStripMenuItem18_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
+    Private Sub ToolStripMenuItemSkinNone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemSkinNone.Click
         SkinID = 1
         ReDrawForm()
     End Sub
 
-    Private Sub 皮肤2ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 皮肤2ToolStripMenuItem.Click
+    Private Sub ToolStripMenuItemSkinMouse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemSkinMouse.Click
         SkinID = 3
         ReDrawForm()
     End Sub
 
 
-    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
+    Private Sub ToolStripMenuItemOpacity10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity10.Click
         Me.Opacity = 0.1
     End Sub
 
-    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
+    Private Sub ToolStripMenuItemOpacity20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity20.Click
         Me.Opacity = 0.2
     End Sub
 
-    Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
+    Private Sub ToolStripMenuItemOpacity30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity30.Click
         Me.Opacity = 0.3
     End Sub
 
-    Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
+    Private Sub ToolStripMenuItemOpacity40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity40.Click
         Me.Opacity = 0.4
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
+    Private Sub ToolStripMenuItemOpacity50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity50.Click
         Me.Opacity = 0.5
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
+    Private Sub ToolStripMenuItemOpacity60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity60.Click
         Me.Opacity = 0.6
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
+    Private Sub ToolStripMenuItemOpacity70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity70.Click
         Me.Opacity = 0.7
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
+    Private Sub ToolStripMenuItemOpacity80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity80.Click
         Me.Opacity = 0.8
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+    Private Sub ToolStripMenuItemOpacity90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity90.Click
         Me.Opacity = 0.9
     End Sub
 
-    Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
+    Private Sub ToolStripMenuItemOpacity100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemOpacity100.Click
         Me.Opacity = 1.0
     End Sub
 

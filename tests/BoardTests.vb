@@ -30,7 +30,7 @@ Public Class BoardTests
     Public Sub SkinMenusSetTheSkinAndRedrawTheBoard()
         If Not InChild(Me) Then Return
         Dim b As FormBoard = Board()
-        Dim items() As ToolStripMenuItem = {b.ToolStripMenuItem18, b.皮肤1ToolStripMenuItem, b.皮肤2ToolStripMenuItem}
+        Dim items() As ToolStripMenuItem = {b.ToolStripMenuItemSkinNone, b.ToolStripMenuItemSkinPencil, b.ToolStripMenuItemSkinMouse}
         For i As Integer = 0 To 2
             Dim before As Image = b.BackgroundImage
             items(i).PerformClick()
@@ -43,7 +43,7 @@ Public Class BoardTests
     Public Sub OpacityMenusSetTheOpacity()
         If Not InChild(Me) Then Return
         Dim b As FormBoard = Board()
-        For Each item As ToolStripMenuItem In b.ToolStripMenuItem6.DropDownItems
+        For Each item As ToolStripMenuItem In b.ToolStripMenuItemOpacity.DropDownItems
             item.PerformClick()
             Assert.Equal(Val(item.Text) / 100, b.Opacity, 2)
         Next
@@ -68,14 +68,14 @@ Public Class BoardTests
     Public Sub TextBackgroundIsShownOrHidden()
         If Not InChild(Me) Then Return
         Dim b As FormBoard = Board()
-        b.ToolStripMenuItem7.PerformClick()
-        Assert.Equal("隐藏文字背景", b.ToolStripMenuItem7.Text)
+        b.ToolStripMenuItemBackground.PerformClick()
+        Assert.Equal("隐藏文字背景", b.ToolStripMenuItemBackground.Text)
         Dim r As Rectangle = b.panTextArea.Bounds
         Dim bmp As Bitmap = b.BackgroundImage
         Assert.Equal(b.panTextArea.BackColor.ToArgb(), bmp.GetPixel(r.Left + 3, r.Bottom - 12).ToArgb())
         Assert.NotEqual(b.panTextArea.BackColor.ToArgb(), bmp.GetPixel(r.Left + 1, r.Bottom - 1).ToArgb())
-        b.ToolStripMenuItem7.PerformClick()
-        Assert.Equal("显示文字背景", b.ToolStripMenuItem7.Text)
+        b.ToolStripMenuItemBackground.PerformClick()
+        Assert.Equal("显示文字背景", b.ToolStripMenuItemBackground.Text)
         Assert.Equal(0, b.panTextArea.Width)
     End Sub
 
@@ -110,8 +110,8 @@ Public Class BoardTests
         End If
         Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").DeleteValue("DesktopDecretary", False)
         Dim b As FormBoard = Board()
-        b.皮肤2ToolStripMenuItem.PerformClick()
-        b.ToolStripMenuItem7.PerformClick()
+        b.ToolStripMenuItemSkinMouse.PerformClick()
+        b.ToolStripMenuItemBackground.PerformClick()
         b.Location = New Point(300, 200)
         Dim answer As New Timer With {.Interval = 200, .Enabled = True}
         AddHandler answer.Tick, Sub()
@@ -127,8 +127,8 @@ Public Class BoardTests
     Public Sub SavedSettingsAreReadBackAtTheNextStart()
         If Not InChild(Me) Then Return
         Dim b As FormBoard = Board()
-        b.皮肤2ToolStripMenuItem.PerformClick()
-        b.ToolStripMenuItem7.PerformClick()
+        b.ToolStripMenuItemSkinMouse.PerformClick()
+        b.ToolStripMenuItemBackground.PerformClick()
         b.ToolStripMenuItemSearch.PerformClick()
         NaoLingTF(1) = True
         NaoLing(1) = #7:30:15 AM#

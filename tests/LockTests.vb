@@ -3,7 +3,7 @@ Public Class LockTests
     Public Sub PasswordSetInUnlockPassIsTheOneThatUnlocks()
         If Not InChild(Me) Then Return
         Dim b As FormBoard = Board()
-        b.ToolStripMenuItem20.PerformClick()
+        b.ToolStripMenuItemLock.PerformClick()
         Shown(Of FormLockScreen)().ButtonUnlock.PerformClick()
         Assert.Null(Shown(Of FormLockScreen)())
         b.桌面解锁密码ToolStripMenuItem.PerformClick()
@@ -12,7 +12,7 @@ Public Class LockTests
         p.TextBoxNew2.Text = "芝麻开门"
         p.ButtonOK.PerformClick()
         Assert.Equal("芝麻开门", UnlockKey)
-        b.ToolStripMenuItem20.PerformClick()
+        b.ToolStripMenuItemLock.PerformClick()
         Dim l As FormLockScreen = Shown(Of FormLockScreen)()
         l.TextBoxPass.Text = "芝麻"
         l.ButtonUnlock.PerformClick()

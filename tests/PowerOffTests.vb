@@ -1,7 +1,7 @@
 Public Class PowerOffTests
     'Sets the timed shutdown in FormPowerOff to this second and lets the board's timer reach it.
     Private Function ShutdownShown(ByVal b As FormBoard) As FormGuanJiTiShi
-        b.ToolStripMenuItem22.PerformClick()
+        b.ToolStripMenuItemPowerOff.PerformClick()
         Dim f As FormPowerOff = Shown(Of FormPowerOff)()
         f.CheckBoxOn.Checked = True
         f.DateTimePickerTime.Value = ThisSecond()
@@ -18,7 +18,7 @@ Public Class PowerOffTests
             Return
         End If
         Dim b As FormBoard = Board()
-        b.皮肤2ToolStripMenuItem.PerformClick()
+        b.ToolStripMenuItemSkinMouse.PerformClick()
         Dim g As FormGuanJiTiShi = ShutdownShown(b)
         Assert.Equal("3", IO.File.ReadAllLines(Application.StartupPath & "/OOptions.Dat")(0))
         Assert.Equal("True", IO.File.ReadAllLines(Application.StartupPath & "/OOptions.Dat")(16))

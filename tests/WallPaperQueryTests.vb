@@ -6,7 +6,7 @@ Public Class WallPaperQueryTests
         Call New Bitmap(30, 20).Save(pictures(0), Imaging.ImageFormat.Png)
         Call New Bitmap(40, 10).Save(pictures(1), Imaging.ImageFormat.Png)
         Dim b As FormBoard = Board()
-        b.ToolStripMenuItem5.PerformClick()
+        b.ToolStripMenuItemWallPaper.PerformClick()
         Dim f As FormWallPaper = Shown(Of FormWallPaper)()
         f.ListBoxPictures.Items.AddRange(pictures)
         f.NumericUpDownMinutes.Value = 5
