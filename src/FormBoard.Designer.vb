@@ -63,7 +63,7 @@ Partial Class FormBoard
         Me.ComboBoxWallPaper = New System.Windows.Forms.ComboBox()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ButtonSearch = New System.Windows.Forms.Button()
-        Me.TextBoxSearChText = New System.Windows.Forms.TextBox()
+        Me.TextBoxSearchText = New System.Windows.Forms.TextBox()
         Me.ContextMenuStripMain.SuspendLayout()
         Me.panTextArea.SuspendLayout()
         Me.SuspendLayout()
@@ -337,14 +337,14 @@ Partial Class FormBoard
         Me.ButtonSearch.Text = "百度搜索"
         Me.ButtonSearch.UseVisualStyleBackColor = False
         '
-        'TextBoxSearChText
+        'TextBoxSearchText
         '
-        Me.TextBoxSearChText.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBoxSearChText.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.TextBoxSearChText.Location = New System.Drawing.Point(70, 14)
-        Me.TextBoxSearChText.Name = "TextBoxSearChText"
-        Me.TextBoxSearChText.Size = New System.Drawing.Size(248, 23)
-        Me.TextBoxSearChText.TabIndex = 0
+        Me.TextBoxSearchText.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBoxSearchText.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.TextBoxSearchText.Location = New System.Drawing.Point(70, 14)
+        Me.TextBoxSearchText.Name = "TextBoxSearchText"
+        Me.TextBoxSearchText.Size = New System.Drawing.Size(248, 23)
+        Me.TextBoxSearchText.TabIndex = 0
         '
         'FormBoard
         '
@@ -354,7 +354,7 @@ Partial Class FormBoard
         Me.ClientSize = New System.Drawing.Size(421, 294)
         Me.ContextMenuStrip = Me.ContextMenuStripMain
         Me.ControlBox = False
-        Me.Controls.Add(Me.TextBoxSearChText)
+        Me.Controls.Add(Me.TextBoxSearchText)
         Me.Controls.Add(Me.panTextArea)
         Me.Controls.Add(Me.ButtonSearch)
         Me.Controls.Add(Me.ComboBoxWallPaper)
@@ -384,7 +384,7 @@ Partial Class FormBoard
     Friend WithEvents ComboBoxWallPaper As System.Windows.Forms.ComboBox
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ButtonSearch As System.Windows.Forms.Button
-    Friend WithEvents TextBoxSearChText As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSearchText As System.Windows.Forms.TextBox
     Friend WithEvents ToolStripMenuItemLock As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator

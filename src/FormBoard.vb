@@ -40,15 +40,15 @@ Public Class FormBoard
             End With
         End Using
         If SearchOn Then
-            TextBoxSearChText.Visible = True
+            TextBoxSearchText.Visible = True
             ButtonSearch.Visible = True
         Else
-            TextBoxSearChText.Visible = False
+            TextBoxSearchText.Visible = False
             ButtonSearch.Visible = False
         End If
-        TextBoxSearChText.Left = lblTitle.Left
-        TextBoxSearChText.Width = Me.ClientSize.Width - 185
-        ButtonSearch.Left = TextBoxSearChText.Left + TextBoxSearChText.Width + 10
+        TextBoxSearchText.Left = lblTitle.Left
+        TextBoxSearchText.Width = Me.ClientSize.Width - 185
+        ButtonSearch.Left = TextBoxSearchText.Left + TextBoxSearchText.Width + 10
         FormBmp = New Bitmap(Me.ClientSize.Width, Me.ClientSize.Height)
         g = Graphics.FromImage(FormBmp)
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
@@ -294,11 +294,11 @@ Public Class FormBoard
         End If
         If SearchOn Then
             ToolStripMenuItemSearch.Text = "隐藏桌面搜索"
-            TextBoxSearChText.Visible = True
+            TextBoxSearchText.Visible = True
             ButtonSearch.Visible = True
         Else
             ToolStripMenuItemSearch.Text = "显示桌面搜索"
-            TextBoxSearChText.Visible = False
+            TextBoxSearchText.Visible = False
             ButtonSearch.Visible = False
         End If
 
@@ -538,10 +538,10 @@ Public Class FormBoard
 
     Private Sub ButtonSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSearch.Click
         Dim sUrl As String
-        If TextBoxSearChText.Text.Trim = "" Then
+        If TextBoxSearchText.Text.Trim = "" Then
             sUrl = "http://www.baidu.com/s?tn=YOUR_BAIDU_TN"
         Else
-            sUrl = "http://www.baidu.com/s?wd=" & Uri.EscapeDataString(TextBoxSearChText.Text.Trim) & "&tn=YOUR_BAIDU_TN"
+            sUrl = "http://www.baidu.com/s?wd=" & Uri.EscapeDataString(TextBoxSearchText.Text.Trim) & "&tn=YOUR_BAIDU_TN"
         End If
         Process.Start(sUrl)
     End Sub

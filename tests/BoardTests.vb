@@ -54,13 +54,13 @@ Public Class BoardTests
         If Not InChild(Me) Then Return
         Dim b As FormBoard = Board()
         b.ToolStripMenuItemSearch.PerformClick()
-        Assert.False(b.TextBoxSearChText.Visible Or b.ButtonSearch.Visible)
+        Assert.False(b.TextBoxSearchText.Visible Or b.ButtonSearch.Visible)
         Assert.Equal("显示桌面搜索", b.ToolStripMenuItemSearch.Text)
         b.ToolStripMenuItemSearch.PerformClick()
-        Assert.True(b.TextBoxSearChText.Visible And b.ButtonSearch.Visible)
-        b.TextBoxSearChText.Text = " 天气 预报 "
+        Assert.True(b.TextBoxSearchText.Visible And b.ButtonSearch.Visible)
+        b.TextBoxSearchText.Text = " 天气 预报 "
         Assert.Equal("http://www.baidu.com/s?wd=%E5%A4%A9%E6%B0%94%20%E9%A2%84%E6%8A%A5&tn=YOUR_BAIDU_TN", BrowserAddress(AddressOf b.ButtonSearch.PerformClick))
-        b.TextBoxSearChText.Text = "  "
+        b.TextBoxSearchText.Text = "  "
         Assert.Equal("http://www.baidu.com/s?tn=YOUR_BAIDU_TN", BrowserAddress(AddressOf b.ButtonSearch.PerformClick))
     End Sub
 
