@@ -53,12 +53,12 @@ Public Class FormBoard
         g = Graphics.FromImage(FormBmp)
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         If BackG Then
-            Using FromPath As Drawing2D.GraphicsPath = GraphicsStuff.RoundedRectanglePath(panTextArea.Bounds, 20, 20)
-                Using FromBr As Brush = New SolidBrush(panTextArea.BackColor)
-                    g.FillPath(FromBr, FromPath)
+            Using BackPath As Drawing2D.GraphicsPath = GraphicsStuff.RoundedRectanglePath(panTextArea.Bounds, 20, 20)
+                Using BackBrush As Brush = New SolidBrush(panTextArea.BackColor)
+                    g.FillPath(BackBrush, BackPath)
                 End Using
-                Using FromPen As Pen = New Pen(Color.DarkBlue, 1)
-                    g.DrawPath(FromPen, FromPath)
+                Using BackPen As Pen = New Pen(Color.DarkBlue, 1)
+                    g.DrawPath(BackPen, BackPath)
                 End Using
             End Using
         End If
@@ -80,9 +80,9 @@ Public Class FormBoard
                 g.DrawImage(gBmp, gBmp.GetBounds(GraphicsUnit.Pixel))
                 gBmp.Dispose()
         End Select
-        Using FromBmp As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath
+        Using TextPath As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath
             Using strFormat As StringFormat = New StringFormat()
-                FromBmp.AddString(lblTitle.Text, lblTitle.Font.FontFamily, lblTitle.Font.Style, lblTitle.Font.Size, lblTitle.Bounds, strFormat)
+                TextPath.AddString(lblTitle.Text, lblTitle.Font.FontFamily, lblTitle.Font.Style, lblTitle.Font.Size, lblTitle.Bounds, strFormat)
             End Using
 
             If Color0.IsEmpty Then Color0 = Color.White
@@ -99,22 +99,22 @@ Public Class FormBoard
                 Col2 = Color2
                 Col3 = Color3
             End If
-            Using FromBr As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(FromBmp.GetBounds(), Col1, Col3, Drawing2D.LinearGradientMode.Horizontal)
+            Using TextBrush As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(TextPath.GetBounds(), Col1, Col3, Drawing2D.LinearGradientMode.Horizontal)
                 Dim BlendEff As Drawing2D.ColorBlend = New Drawing2D.ColorBlend()
                 BlendEff.Colors = New Color() {Col1, Col2, Col3}
                 BlendEff.Positions = New Single() {0.0F, 0.5F, 1.0F}
-                FromBr.InterpolationColors = BlendEff
-                g.FillPath(FromBr, FromBmp)
+                TextBrush.InterpolationColors = BlendEff
+                g.FillPath(TextBrush, TextPath)
             End Using
             If LunKuoXian Then
-                Dim TmpPen As Color
+                Dim OutlineColor As Color
                 If Color4.IsEmpty Then
-                    TmpPen = Color.Lime
+                    OutlineColor = Color.Lime
                 Else
-                    TmpPen = Color4
+                    OutlineColor = Color4
                 End If
-                Using FromPen As Pen = New Pen(TmpPen, 0.2)
-                    g.DrawPath(FromPen, FromBmp)
+                Using OutlinePen As Pen = New Pen(OutlineColor, 0.2)
+                    g.DrawPath(OutlinePen, TextPath)
                 End Using
             End If
         End Using
