@@ -156,10 +156,10 @@ Public Class FormBoard
             Color4 = Color.FromArgb(tmpArray(0), tmpArray(1), tmpArray(2), tmpArray(3))
             Try
                 tmp = SR2.ReadLine()
-                Dim FontArray(2 - 1) As String, FontName As String
+                Dim FontArray(1) As String, FontName As String
                 Dim FontSize As Single
                 FontArray = Split(tmp, "=")
-                FontName = FontArray(1).Substring(0, Len(FontArray(1).ToString) - 1)
+                FontName = FontArray(1).Substring(0, Len(FontArray(1)) - 1)
                 tmp = SR2.ReadLine()
                 FontSize = CSng(tmp)
                 tmp = SR2.ReadLine()
@@ -364,8 +364,7 @@ Public Class FormBoard
                 If (NaoLingTF(i)) And (Now.TimeOfDay > NaoLing(i).TimeOfDay) And (Now.TimeOfDay < DateAdd(DateInterval.Second, 30, NaoLing(i)).TimeOfDay) Then
                     FormNaoNaoNao.Show()
                     FormNaoNaoNao.Label1.Text = NaoLing(i).TimeOfDay.ToString & "到了，闹铃进行中。"
-                    Dim tmp As String = Application.StartupPath
-                    My.Computer.Audio.Play(tmp & "\wav\chimes.wav", AudioPlayMode.Background)
+                    My.Computer.Audio.Play(Application.StartupPath & "\wav\chimes.wav", AudioPlayMode.Background)
                 End If
             Next
             If Not (TiXingTime Is Nothing) Then
@@ -484,9 +483,8 @@ Public Class FormBoard
             FilePath = Application.StartupPath
             FilePath = FilePath & "\Alert.Dat"
             SW2 = New IO.StreamWriter(FilePath, False, System.Text.Encoding.Default)
-            Dim Tmp As Integer, i As Integer
-            Tmp = UBound(TiXingTime)
-            SW2.WriteLine(Tmp)
+            Dim i As Integer
+            SW2.WriteLine(UBound(TiXingTime))
             SW2.Flush()
             For i = 0 To UBound(TiXingTime)
                 SW2.WriteLine(TiXingTime(i))
